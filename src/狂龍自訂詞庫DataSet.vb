@@ -4,7 +4,7 @@ Imports System.Data.Common
 ''' <summary>
 ''' The three phrase tables of the dictionary, each with the columns ID, 詞句 and 編碼.
 ''' </summary>
-Partial Public Class 狂龍自訂詞庫DataSet
+Public Class 狂龍自訂詞庫DataSet
     Inherits DataSet
 
     Public ReadOnly Property 二字詞 As New 詞庫DataTable("二字詞")
