@@ -53,6 +53,10 @@ Namespace 狂龍自訂詞庫DataSetTableAdapters
             Return ConfigurationManager.ConnectionStrings("狂龍自訂詞庫ConnectionString")
         End Function
 
+        Private Shared Function Factory() As DbProviderFactory
+            Return DbProviderFactories.GetFactory(Setting().ProviderName)
+        End Function
+
         Private Shared Function CreateCommand(ByVal factory As DbProviderFactory, ByVal sql As String, ByVal ParamArray values() As Object) As DbCommand
             Dim command = factory.CreateCommand()
             command.Connection = factory.CreateConnection()
@@ -67,7 +71,7 @@ Namespace 狂龍自訂詞庫DataSetTableAdapters
         End Function
 
         Private Function CreateAdapter() As DbDataAdapter
-            Dim provider = DbProviderFactories.GetFactory(Setting().ProviderName)
+            Dim provider = Factory()
             Dim adapter = provider.CreateDataAdapter()
             adapter.SelectCommand = CreateCommand(provider, "SELECT ID, 詞句, 編碼 FROM [" & TableName & "] ORDER BY ID")
             Dim builder = provider.CreateCommandBuilder()
@@ -76,13 +80,9 @@ Namespace 狂龍自訂詞庫DataSetTableAdapters
         End Function
 
         Private Function Execute(ByVal sql As String, ByVal ParamArray values() As Object) As Integer
-            Using command = CreateCommand(DbProviderFactories.GetFactory(Setting().ProviderName), sql, values)
-                command.Connection.Open()
-                Try
-                    Return command.ExecuteNonQuery()
-                Finally
-                    command.Connection.Close()
-                End Try
+            Using command = CreateCommand(Factory(), sql, values), connection = command.Connection
+                connection.Open()
+                Return command.ExecuteNonQuery()
             End Using
         End Function
 
