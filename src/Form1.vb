@@ -26,10 +26,10 @@ Public Class Form1
         ' one of the three exact table names. Any other typed text makes every handler here do
         ' nothing.
         If ComboBox1.Text = "二字詞" And Text1.Text <> "" And Text2.Text <> "" Then
-            ' The new ID is the row count plus one, so a table holding 5 rows gets ID 6. Count is
-            ' read from the DataSet, which is why every insert is followed by a Fill. Without it,
-            ' the next insert would see a stale count.
-            Me.二字詞TableAdapter.Insert(Me.狂龍自訂詞庫DataSet.二字詞.Count + 1, Text1.Text, Text2.Text)
+            ' The new ID is the largest ID plus one, so a table holding IDs 1, 3 and 5 gets ID 6
+            ' and an empty one gets ID 1. It is read from the DataSet, which is why every insert is
+            ' followed by a Fill. Without it, the next insert would see a stale ID.
+            Me.二字詞TableAdapter.Insert(Val(Me.狂龍自訂詞庫DataSet.二字詞.Compute("Max(ID)", "").ToString) + 1, Text1.Text, Text2.Text)
             '向資料庫二字庫新增詞 會直接同步測試資料庫 所以連同後面的 資料庫更新 與 資料表讀取 是不必要的
             Me.二字詞TableAdapter.Fill(Me.狂龍自訂詞庫DataSet.二字詞)  '會直接同步測試資料庫 所以連同後面的 資料庫更新 與 資料表讀取 是不必要的
             Text1.Text = ""
@@ -38,7 +38,7 @@ Public Class Form1
             Exit Sub
         End If
         If ComboBox1.Text = "三四字詞" And Text1.Text <> "" And Text2.Text <> "" Then
-            Me.三四字詞TableAdapter.Insert(Me.狂龍自訂詞庫DataSet.三四字詞.Count + 1, Text1.Text, Text2.Text)
+            Me.三四字詞TableAdapter.Insert(Val(Me.狂龍自訂詞庫DataSet.三四字詞.Compute("Max(ID)", "").ToString) + 1, Text1.Text, Text2.Text)
             Me.三四字詞TableAdapter.Fill(Me.狂龍自訂詞庫DataSet.三四字詞)  '會直接同步測試資料庫 所以連同後面的 資料庫更新 與 資料表讀取 是不必要的
             Text1.Text = ""
             Text2.Text = ""
@@ -46,7 +46,7 @@ Public Class Form1
             Exit Sub
         End If
         If ComboBox1.Text = "五至九字詞" And Text1.Text <> "" And Text2.Text <> "" Then
-            Me.五至九字詞TableAdapter.Insert(Me.狂龍自訂詞庫DataSet.五至九字詞.Count + 1, Text1.Text, Text2.Text)
+            Me.五至九字詞TableAdapter.Insert(Val(Me.狂龍自訂詞庫DataSet.五至九字詞.Compute("Max(ID)", "").ToString) + 1, Text1.Text, Text2.Text)
             Me.五至九字詞TableAdapter.Fill(Me.狂龍自訂詞庫DataSet.五至九字詞)  '會直接同步測試資料庫 所以連同後面的 資料庫更新 與 資料表讀取 是不必要的
             Text1.Text = ""
             Text2.Text = ""
@@ -58,6 +58,8 @@ Public Class Form1
     Private Sub Button2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button2.Click
         If ComboBox1.Text = "二字詞" Then
             二字詞BindingSource.MoveNext() '更新可以改變 ID順序 然後測試先將單位順序 依關連式更新 所以使用這方式將ID順序錯置
+            ' MoveNext cannot leave the last row, so EndEdit commits the edit of the current row.
+            二字詞BindingSource.EndEdit()
             ' Update sends the DataSet's pending changes to the database. The Fill afterwards
             ' reloads the table so the grid shows what was stored.
             Me.二字詞TableAdapter.Update(Me.狂龍自訂詞庫DataSet.二字詞) '實際不會直接進入實體資料庫 所以後續 資料庫更新 與 資料表讀取 是必須的
@@ -66,12 +68,14 @@ Public Class Form1
         End If
         If ComboBox1.Text = "三四字詞" Then
             二字詞BindingSource.MoveNext()  '更新可以改變 ID順序 然後測試先將單位順序 依關連式更新 所以使用這方式將ID順序錯置
+            二字詞BindingSource.EndEdit()
             Me.三四字詞TableAdapter.Update(Me.狂龍自訂詞庫DataSet.三四字詞)  '實際不會直接進入實體資料庫 所以後續 資料庫更新 與 資料表讀取 是必須的
             Me.三四字詞TableAdapter.Fill(Me.狂龍自訂詞庫DataSet.三四字詞)
             Exit Sub
         End If
         If ComboBox1.Text = "五至九字詞" Then
             二字詞BindingSource.MoveNext()  '更新可以改變 ID順序 然後測試先將單位順序 依關連式更新 所以使用這方式將ID順序錯置
+            二字詞BindingSource.EndEdit()
             Me.五至九字詞TableAdapter.Update(Me.狂龍自訂詞庫DataSet.五至九字詞)  '實際不會直接進入實體資料庫 所以後續 資料庫更新 與 資料表讀取 是必須的
             Me.五至九字詞TableAdapter.Fill(Me.狂龍自訂詞庫DataSet.五至九字詞)
             Exit Sub
@@ -111,19 +115,19 @@ Public Class Form1
     Private Sub BindingNavigatorAddNewItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles BindingNavigatorAddNewItem.Click
         'New 先新的後更資料庫 在按新的新增其實是加上我們自動生成器添入資料在更新資料庫 然後實際讀取資料庫是必須做一樣動作 快速方法 將 實體資料更新 和 資料庫讀取再次往下複製 更快速更新資料庫順序ID
         If ComboBox1.Text = "二字詞" Then
-            ' This adds a placeholder row with 新增 as both phrase and code, using the same Count +
-            ' 1 ID rule as Button1.
-            Me.二字詞TableAdapter.Insert(Me.狂龍自訂詞庫DataSet.二字詞.Count + 1, "新增", "新增")  '實際有直接使用實體 更新測試資料庫 加速 先別按新的
+            ' This adds a placeholder row with 新增 as both phrase and code, using the same largest
+            ' ID plus one rule as Button1.
+            Me.二字詞TableAdapter.Insert(Val(Me.狂龍自訂詞庫DataSet.二字詞.Compute("Max(ID)", "").ToString) + 1, "新增", "新增")  '實際有直接使用實體 更新測試資料庫 加速 先別按新的
             Me.二字詞TableAdapter.Fill(Me.狂龍自訂詞庫DataSet.二字詞)  '會直接同步測試資料庫 就必須讀取資料庫
             Exit Sub
         End If
         If ComboBox1.Text = "三四字詞" Then
-            Me.三四字詞TableAdapter.Insert(Me.狂龍自訂詞庫DataSet.三四字詞.Count + 1, "新增", "新增")  '實際有直接使用實體 更新測試資料庫 加速 先別按新的
+            Me.三四字詞TableAdapter.Insert(Val(Me.狂龍自訂詞庫DataSet.三四字詞.Compute("Max(ID)", "").ToString) + 1, "新增", "新增")  '實際有直接使用實體 更新測試資料庫 加速 先別按新的
             Me.三四字詞TableAdapter.Fill(Me.狂龍自訂詞庫DataSet.三四字詞)  '會直接同步測試資料庫 就必須讀取資料庫
             Exit Sub
         End If
         If ComboBox1.Text = "五至九字詞" Then
-            Me.五至九字詞TableAdapter.Insert(Me.狂龍自訂詞庫DataSet.五至九字詞.Count + 1, "新增", "新增")  '實際有直接使用實體 更新測試資料庫 加速 先別按新的
+            Me.五至九字詞TableAdapter.Insert(Val(Me.狂龍自訂詞庫DataSet.五至九字詞.Compute("Max(ID)", "").ToString) + 1, "新增", "新增")  '實際有直接使用實體 更新測試資料庫 加速 先別按新的
             Me.五至九字詞TableAdapter.Fill(Me.狂龍自訂詞庫DataSet.五至九字詞)  '會直接同步測試資料庫 就必須讀取資料庫
             Exit Sub
         End If

@@ -95,7 +95,7 @@ Public Class Form1Tests
     End Sub
 
     <Fact>
-    Public Sub AddPhraseStoresCountPlusOneInChosenTable()
+    Public Sub AddPhraseStoresLargestIDPlusOneInChosenTable()
         Find("ComboBox1").SelectedIndex = 1
         Find("Text1").Text = "天空之鏡"
         Find("Text2").Text = "ㄊㄎㄓㄐ"
@@ -106,6 +106,12 @@ Public Class Form1Tests
         Find("Text1").Text = "無碼"
         Find("Button1").PerformClick()
         Assert.Equal("1 天空之城 ㄊㄎㄓㄔ|2 天空之鏡 ㄊㄎㄓㄐ", Stored("三四字詞"))
+
+        ClickNavigator("BindingNavigatorMoveFirstItem")
+        ClickNavigator("BindingNavigatorDeleteItem")
+        Find("Text2").Text = "ㄨㄇ"
+        Find("Button1").PerformClick()
+        Assert.Equal("2 天空之鏡 ㄊㄎㄓㄐ|3 無碼 ㄨㄇ", Stored("三四字詞"))
     End Sub
 
     <Fact>
@@ -115,6 +121,14 @@ Public Class Form1Tests
         grid.Rows(1).Cells(0).Value = 9
         Find("Button2").PerformClick()
         Assert.Equal("1 晴空 ㄊㄎ|3 天下 ㄊㄒ|9 大地 ㄉㄉ", Stored("二字詞"))
+
+        ' On .NET the grid and bound text boxes open the row's edit like this before they set a value.
+        ClickNavigator("BindingNavigatorMoveLastItem")
+        Dim last = Find("BindingNavigator1").BindingSource.Current
+        last.BeginEdit()
+        last("詞句") = "大海"
+        Find("Button2").PerformClick()
+        Assert.Equal("1 晴空 ㄊㄎ|3 天下 ㄊㄒ|9 大海 ㄉㄉ", Stored("二字詞"))
     End Sub
 
     <Fact>
@@ -130,6 +144,11 @@ Public Class Form1Tests
         ClickNavigator("BindingNavigatorAddNewItem")
         Assert.Equal("1 天空 ㄊㄎ|2 大地 ㄉㄉ|3 天下 ㄊㄒ|4 新增 新增", Stored("二字詞"))
         Assert.Equal("1 天空 ㄊㄎ|2 大地 ㄉㄉ|3 天下 ㄊㄒ|4 新增 新增", GridRows())
+
+        ClickNavigator("BindingNavigatorMoveFirstItem")
+        ClickNavigator("BindingNavigatorDeleteItem")
+        ClickNavigator("BindingNavigatorAddNewItem")
+        Assert.Equal("2 大地 ㄉㄉ|3 天下 ㄊㄒ|4 新增 新增|5 新增 新增", Stored("二字詞"))
     End Sub
 
     <Fact>
