@@ -29,7 +29,7 @@ Public Class Form1
             ' The new ID is the largest ID plus one, so a table holding IDs 1, 3 and 5 gets ID 6
             ' and an empty one gets ID 1. It is read from the DataSet, which is why every insert is
             ' followed by a Fill. Without it, the next insert would see a stale ID.
-            Me.二字詞TableAdapter.Insert(Val(Me.狂龍自訂詞庫DataSet.二字詞.Compute("Max(ID)", "").ToString) + 1, Text1.Text, Text2.Text)
+            Me.二字詞TableAdapter.Insert(Me.狂龍自訂詞庫DataSet.二字詞.NextID, Text1.Text, Text2.Text)
             '向資料庫二字庫新增詞 會直接同步測試資料庫 所以連同後面的 資料庫更新 與 資料表讀取 是不必要的
             Me.二字詞TableAdapter.Fill(Me.狂龍自訂詞庫DataSet.二字詞)  '會直接同步測試資料庫 所以連同後面的 資料庫更新 與 資料表讀取 是不必要的
             Text1.Text = ""
@@ -38,7 +38,7 @@ Public Class Form1
             Exit Sub
         End If
         If ComboBox1.Text = "三四字詞" And Text1.Text <> "" And Text2.Text <> "" Then
-            Me.三四字詞TableAdapter.Insert(Val(Me.狂龍自訂詞庫DataSet.三四字詞.Compute("Max(ID)", "").ToString) + 1, Text1.Text, Text2.Text)
+            Me.三四字詞TableAdapter.Insert(Me.狂龍自訂詞庫DataSet.三四字詞.NextID, Text1.Text, Text2.Text)
             Me.三四字詞TableAdapter.Fill(Me.狂龍自訂詞庫DataSet.三四字詞)  '會直接同步測試資料庫 所以連同後面的 資料庫更新 與 資料表讀取 是不必要的
             Text1.Text = ""
             Text2.Text = ""
@@ -46,7 +46,7 @@ Public Class Form1
             Exit Sub
         End If
         If ComboBox1.Text = "五至九字詞" And Text1.Text <> "" And Text2.Text <> "" Then
-            Me.五至九字詞TableAdapter.Insert(Val(Me.狂龍自訂詞庫DataSet.五至九字詞.Compute("Max(ID)", "").ToString) + 1, Text1.Text, Text2.Text)
+            Me.五至九字詞TableAdapter.Insert(Me.狂龍自訂詞庫DataSet.五至九字詞.NextID, Text1.Text, Text2.Text)
             Me.五至九字詞TableAdapter.Fill(Me.狂龍自訂詞庫DataSet.五至九字詞)  '會直接同步測試資料庫 所以連同後面的 資料庫更新 與 資料表讀取 是不必要的
             Text1.Text = ""
             Text2.Text = ""
@@ -117,17 +117,17 @@ Public Class Form1
         If ComboBox1.Text = "二字詞" Then
             ' This adds a placeholder row with 新增 as both phrase and code, using the same largest
             ' ID plus one rule as Button1.
-            Me.二字詞TableAdapter.Insert(Val(Me.狂龍自訂詞庫DataSet.二字詞.Compute("Max(ID)", "").ToString) + 1, "新增", "新增")  '實際有直接使用實體 更新測試資料庫 加速 先別按新的
+            Me.二字詞TableAdapter.Insert(Me.狂龍自訂詞庫DataSet.二字詞.NextID, "新增", "新增")  '實際有直接使用實體 更新測試資料庫 加速 先別按新的
             Me.二字詞TableAdapter.Fill(Me.狂龍自訂詞庫DataSet.二字詞)  '會直接同步測試資料庫 就必須讀取資料庫
             Exit Sub
         End If
         If ComboBox1.Text = "三四字詞" Then
-            Me.三四字詞TableAdapter.Insert(Val(Me.狂龍自訂詞庫DataSet.三四字詞.Compute("Max(ID)", "").ToString) + 1, "新增", "新增")  '實際有直接使用實體 更新測試資料庫 加速 先別按新的
+            Me.三四字詞TableAdapter.Insert(Me.狂龍自訂詞庫DataSet.三四字詞.NextID, "新增", "新增")  '實際有直接使用實體 更新測試資料庫 加速 先別按新的
             Me.三四字詞TableAdapter.Fill(Me.狂龍自訂詞庫DataSet.三四字詞)  '會直接同步測試資料庫 就必須讀取資料庫
             Exit Sub
         End If
         If ComboBox1.Text = "五至九字詞" Then
-            Me.五至九字詞TableAdapter.Insert(Val(Me.狂龍自訂詞庫DataSet.五至九字詞.Compute("Max(ID)", "").ToString) + 1, "新增", "新增")  '實際有直接使用實體 更新測試資料庫 加速 先別按新的
+            Me.五至九字詞TableAdapter.Insert(Me.狂龍自訂詞庫DataSet.五至九字詞.NextID, "新增", "新增")  '實際有直接使用實體 更新測試資料庫 加速 先別按新的
             Me.五至九字詞TableAdapter.Fill(Me.狂龍自訂詞庫DataSet.五至九字詞)  '會直接同步測試資料庫 就必須讀取資料庫
             Exit Sub
         End If

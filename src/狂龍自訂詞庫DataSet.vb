@@ -30,6 +30,13 @@ Public Class 狂龍自訂詞庫DataSet
                 Return Rows.Count
             End Get
         End Property
+
+        ''' <summary>The ID that a new row takes: the largest ID plus one, or 1 in an empty table.</summary>
+        Public ReadOnly Property NextID As Integer
+            Get
+                Return Val(Compute("Max(ID)", "").ToString) + 1
+            End Get
+        End Property
     End Class
 End Class
 
