@@ -196,7 +196,6 @@ Public Class Form1
     ''' The box is never cleared here, so results from earlier clicks stay above the new ones.
     ''' </summary>
     Private Sub Button4_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button4.Click
-        Dim FindResult As RichTextBox
         If ComboBox1.Text = "二字詞" And Text5.Text <> "" Then
             Counter1 = 0
             DataBase_Count1 = Me.狂龍自訂詞庫DataSet.二字詞.Count
@@ -209,8 +208,7 @@ Public Class Form1
                     ' text comes back whole and cannot match.
                     Find_Doubel = Mid(Text3.Text, 1, Word_Len)
                     If Text5.Text = Find_Doubel Then
-                        FindResult = RichTextBox1
-                        FindResult.Text = RichTextBox1.Text & TextBox1.Text & " " & Text3.Text & vbNewLine
+                        RichTextBox1.Text = RichTextBox1.Text & TextBox1.Text & " " & Text3.Text & vbNewLine
                         二字詞BindingSource.MoveNext() '資料庫位置ID加一
                     Else
                         二字詞BindingSource.MoveNext() '資料庫位置ID加一
@@ -230,8 +228,7 @@ Public Class Form1
                     Word_Len = Len(Text5.Text)
                     Find_Doubel = Mid(Text3.Text, 1, Word_Len)
                     If Text5.Text = Find_Doubel Then
-                        FindResult = RichTextBox1
-                        FindResult.Text = RichTextBox1.Text & TextBox1.Text & " " & Text3.Text & vbNewLine
+                        RichTextBox1.Text = RichTextBox1.Text & TextBox1.Text & " " & Text3.Text & vbNewLine
                         二字詞BindingSource.MoveNext() '資料庫位置ID加一
                     Else
                         二字詞BindingSource.MoveNext() '資料庫位置ID加一
@@ -251,8 +248,7 @@ Public Class Form1
                     Word_Len = Len(Text5.Text)
                     Find_Doubel = Mid(Text3.Text, 1, Word_Len)
                     If Text5.Text = Find_Doubel Then
-                        FindResult = RichTextBox1
-                        FindResult.Text = RichTextBox1.Text & TextBox1.Text & " " & Text3.Text & vbNewLine
+                        RichTextBox1.Text = RichTextBox1.Text & TextBox1.Text & " " & Text3.Text & vbNewLine
                         二字詞BindingSource.MoveNext() '資料庫位置ID加一
                     Else
                         二字詞BindingSource.MoveNext() '資料庫位置ID加一
