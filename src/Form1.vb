@@ -1,5 +1,5 @@
 Public Class Form1
-    Dim DataBase_Count1, DataBase_Count2, Counter1 As Long
+    Dim DataBase_Count1, Counter1 As Long
     Dim Find_Doubel As String
     Dim Word_Len As Long
     Dim Change_Color_cmp As Long
